@@ -102,8 +102,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit28.SelectedItem
                 tmpCPhone1V3 = New ContactEntry
                 tmpCPhone1V3.Caption = ComboCaption
-                tmpCPhone1V3.ContactKind = ComboContactType
-                tmpCPhone1V3.Text = Me.TextEdit7.Text
+                tmpCPhone1V3.Type = ComboContactType
+                tmpCPhone1V3.Value = Me.TextEdit7.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone1V3)
             End If
 
@@ -113,8 +113,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit29.SelectedItem
                 tmpCPhone2V3 = New ContactEntry
                 tmpCPhone2V3.Caption = ComboCaption
-                tmpCPhone2V3.ContactKind = ComboContactType
-                tmpCPhone2V3.Text = Me.TextEdit6.Text
+                tmpCPhone2V3.Type = ComboContactType
+                tmpCPhone2V3.Value = Me.TextEdit6.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone2V3)
             End If
 
@@ -124,8 +124,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit30.SelectedItem
                 tmpCPhone5V3 = New ContactEntry
                 tmpCPhone5V3.Caption = ComboCaption
-                tmpCPhone5V3.ContactKind = ComboContactType
-                tmpCPhone5V3.Text = Me.TextEdit5.Text
+                tmpCPhone5V3.Type = ComboContactType
+                tmpCPhone5V3.Value = Me.TextEdit5.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone5V3)
             End If
 
@@ -135,8 +135,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit31.SelectedItem
                 tmpCPhone6V3 = New ContactEntry
                 tmpCPhone6V3.Caption = ComboCaption
-                tmpCPhone6V3.ContactKind = ComboContactType
-                tmpCPhone6V3.Text = Me.TextEdit1.Text
+                tmpCPhone6V3.Type = ComboContactType
+                tmpCPhone6V3.Value = Me.TextEdit1.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone6V3)
             End If
 
@@ -146,8 +146,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit32.SelectedItem
                 tmpCPhone7V3 = New ContactEntry
                 tmpCPhone7V3.Caption = ComboCaption
-                tmpCPhone7V3.ContactKind = ComboContactType
-                tmpCPhone7V3.Text = Me.TextEdit9.Text
+                tmpCPhone7V3.Type = ComboContactType
+                tmpCPhone7V3.Value = Me.TextEdit9.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone7V3)
             End If
 
@@ -157,8 +157,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit33.SelectedItem
                 tmpCPhone8V3 = New ContactEntry
                 tmpCPhone8V3.Caption = ComboCaption
-                tmpCPhone8V3.ContactKind = ComboContactType
-                tmpCPhone8V3.Text = Me.TextEdit12.Text
+                tmpCPhone8V3.Type = ComboContactType
+                tmpCPhone8V3.Value = Me.TextEdit12.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone8V3)
             End If
 
@@ -168,8 +168,8 @@ Public NotInheritable Class ContactForm
                 Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit34.SelectedItem
                 tmpCPhone9V3 = New ContactEntry
                 tmpCPhone9V3.Caption = ComboCaption
-                tmpCPhone9V3.ContactKind = ComboContactType
-                tmpCPhone9V3.Text = Me.TextEdit11.Text
+                tmpCPhone9V3.Type = ComboContactType
+                tmpCPhone9V3.Value = Me.TextEdit11.Text
                 tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone9V3)
             End If
 

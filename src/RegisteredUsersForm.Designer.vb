@@ -426,7 +426,7 @@ Partial Class RegisteredUsersForm
         'AreaCodeColumn
         '
         Me.AreaCodeColumn.Caption = "Ortsvorwahl"
-        Me.AreaCodeColumn.FieldName = "Ortsvorwahl"
+        Me.AreaCodeColumn.FieldName = "CityCode"
         Me.AreaCodeColumn.Name = "GridColumn6"
         Me.AreaCodeColumn.Visible = True
         Me.AreaCodeColumn.VisibleIndex = 5
@@ -442,7 +442,7 @@ Partial Class RegisteredUsersForm
         'ExtensionColumn
         '
         Me.ExtensionColumn.Caption = "Durchwahl"
-        Me.ExtensionColumn.FieldName = "Durchwahl"
+        Me.ExtensionColumn.FieldName = "Extension"
         Me.ExtensionColumn.Name = "GridColumn8"
         Me.ExtensionColumn.Visible = True
         Me.ExtensionColumn.VisibleIndex = 7

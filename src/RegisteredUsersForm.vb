@@ -228,10 +228,10 @@ Gemaess vereinbarter Vertrag sind entsp. Eilechselung der Domain Import notwendi
 
     ''' <summary>
     ''' This builds a binding path under the Customer member. For example, "FirstName" becomes
-    ''' "[Customer].FirstName".
+    ''' "Customer.FirstName".
     ''' </summary>
     Private Function GetPropertyName(ByVal propertyName As String) As String
-        Return String.Format("[{0}].{1}", "Customer", propertyName)
+        Return String.Format("{0}.{1}", "Customer", propertyName)
     End Function
 
     ''' <summary>
