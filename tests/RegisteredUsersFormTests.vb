@@ -84,22 +84,17 @@ Public Class RegisteredUsersFormTests
     <Fact>
     Public Sub ExportWritesTheGridAndReportsWhenTheFileCannotBeOpened()
         Dim target = Path.Combine(NewFolder(), "export.xlsx")
-        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
         Dim message As String = Nothing
         Using form As New RegisteredUsersForm()
             form.Show()
             form.RegisteredUsersBindingSource.Add(New RegisteredUser With {.WindowsUserName = "eberg", .CityCode = "0221", .Extension = "12", .BenutzerTyp = "Customer"})
-            Environment.SetEnvironmentVariable("PATH", NewFolder())
-            Try
-                Answering(Sub() form.ExportButton.PerformClick(),
-                          Sub(dialog) ChooseFile(dialog, target),
-                          Sub(box)
-                              message = box.Text
-                              PressOk(box)
-                          End Sub)
-            Finally
-                Environment.SetEnvironmentVariable("PATH", searchPath)
-            End Try
+            ' No application opens .xlsx files here, so opening the exported file fails.
+            Answering(Sub() form.ExportButton.PerformClick(),
+                      Sub(dialog) ChooseFile(dialog, target),
+                      Sub(box)
+                          message = box.Text
+                          PressOk(box)
+                      End Sub)
         End Using
 
         Assert.Equal("Exportieren der Datei", message)
