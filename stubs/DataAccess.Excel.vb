@@ -19,12 +19,9 @@ Namespace DevExpress.DataAccess.Excel
         Public Property SourceOptions As New ExcelSourceOptions(New ExcelWorksheetSettings())
 
         Public Sub Fill()
-            Dim settings = TryCast(SourceOptions.ImportSettings, ExcelWorksheetSettings)
+            Dim settings = DirectCast(SourceOptions.ImportSettings, ExcelWorksheetSettings)
             Using book As New XLWorkbook(FileName)
-                Dim sheet = If(settings Is Nothing OrElse String.IsNullOrEmpty(settings.WorksheetName),
-                               book.Worksheet(1), book.Worksheet(settings.WorksheetName))
-                Dim range = If(settings Is Nothing OrElse String.IsNullOrEmpty(settings.CellRange),
-                               sheet.RangeUsed(), sheet.Range(settings.CellRange))
+                Dim range = book.Worksheet(settings.WorksheetName).RangeUsed()
                 Dim columns As New List(Of ViewColumn)
                 Dim rows As New List(Of ViewRow)
                 If range IsNot Nothing Then

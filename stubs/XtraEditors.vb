@@ -211,19 +211,12 @@ Namespace DevExpress.XtraEditors
         Public Property StyleController As Object
 
         ''' <summary>
-        ''' A click runs the command with the parameter; the button is enabled while the command can
-        ''' execute. The third argument is accepted for the callers' three-argument form and not used.
+        ''' A click runs the command with the parameter. The third argument is accepted for the
+        ''' callers' three-argument form and not used.
         ''' </summary>
         Public Sub BindCommand(command As ICommand, Optional parameter As Object = Nothing, Optional unused As Object = Nothing)
-            If Me.command IsNot Nothing Then RemoveHandler Me.command.CanExecuteChanged, AddressOf UpdateEnabled
             Me.command = command
             commandParameter = parameter
-            If command IsNot Nothing Then AddHandler command.CanExecuteChanged, AddressOf UpdateEnabled
-            UpdateEnabled(Me, EventArgs.Empty)
-        End Sub
-
-        Private Sub UpdateEnabled(sender As Object, e As EventArgs)
-            If command IsNot Nothing Then Enabled = command.CanExecute(commandParameter)
         End Sub
 
         Protected Overrides Sub OnClick(e As EventArgs)
@@ -483,20 +476,6 @@ Namespace DevExpress.XtraEditors.Controls
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
-        Protected Overrides Sub SetItem(index As Integer, item As EditorButton)
-            MyBase.SetItem(index, item)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
     End Class
 
     ''' <summary>Items of a combo box; once attached to a ComboBox's item list, changes go to it as well.</summary>
@@ -524,20 +503,6 @@ Namespace DevExpress.XtraEditors.Controls
             target?.Insert(index, item)
         End Sub
 
-        Protected Overrides Sub SetItem(index As Integer, item As Object)
-            MyBase.SetItem(index, item)
-            If target IsNot Nothing Then target(index) = item
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            target?.RemoveAt(index)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            target?.Clear()
-        End Sub
     End Class
 
 End Namespace

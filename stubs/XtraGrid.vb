@@ -256,26 +256,17 @@ End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Base
 
+    ''' <summary>A view of the grid; the grid reads its settings when its initialisation ends.</summary>
     Public MustInherit Class BaseView
         Implements ISupportInitialize
-
-        Private initializing As Boolean
 
         Public Property Name As String
         Public Property GridControl As GridControl
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            initializing = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            initializing = False
-            Changed()
-        End Sub
-
-        ''' <summary>Lets the grid showing this view pick up a change.</summary>
-        Friend Sub Changed()
-            If Not initializing AndAlso GridControl IsNot Nothing AndAlso GridControl.MainView Is Me Then GridControl.RefreshView()
         End Sub
     End Class
 
@@ -292,13 +283,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridView
         Inherits BaseView
 
-        Public Sub New()
-            Columns = New GridColumnCollection(Me)
-            OptionsView = New GridOptionsView(Me)
-        End Sub
-
-        Public ReadOnly Property Columns As GridColumnCollection
-        Public ReadOnly Property OptionsView As GridOptionsView
+        Public ReadOnly Property Columns As New GridColumnCollection
+        Public ReadOnly Property OptionsView As New GridOptionsView
 
         ''' <summary>Columns with Visible set, in VisibleIndex order.</summary>
         Friend Function VisibleColumns() As List(Of GridColumn)
@@ -307,23 +293,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Class
 
     Public Class GridOptionsView
-        Private ReadOnly view As GridView
-        Private m_NewItemRowPosition As NewItemRowPosition
-
-        Friend Sub New(view As GridView)
-            Me.view = view
-        End Sub
-
         Public Property NewItemRowPosition As NewItemRowPosition
-            Get
-                Return m_NewItemRowPosition
-            End Get
-            Set(value As NewItemRowPosition)
-                m_NewItemRowPosition = value
-                view.Changed()
-            End Set
-        End Property
-
         Public Property ShowAutoFilterRow As Boolean
     End Class
 
@@ -332,98 +302,16 @@ End Namespace
 Namespace DevExpress.XtraGrid.Columns
 
     Public Class GridColumn
-        Private m_Caption As String
-        Private m_FieldName As String
-        Private m_Visible As Boolean
-        Private m_VisibleIndex As Integer = -1
-
-        Friend Property View As BaseView
-
         Public Property Name As String
         Public Property ColumnEdit As RepositoryItem
-
         Public Property Caption As String
-            Get
-                Return m_Caption
-            End Get
-            Set(value As String)
-                Update(m_Caption, value)
-            End Set
-        End Property
-
         Public Property FieldName As String
-            Get
-                Return m_FieldName
-            End Get
-            Set(value As String)
-                Update(m_FieldName, value)
-            End Set
-        End Property
-
         Public Property Visible As Boolean
-            Get
-                Return m_Visible
-            End Get
-            Set(value As Boolean)
-                Update(m_Visible, value)
-            End Set
-        End Property
-
-        Public Property VisibleIndex As Integer
-            Get
-                Return m_VisibleIndex
-            End Get
-            Set(value As Integer)
-                Update(m_VisibleIndex, value)
-            End Set
-        End Property
-
-        Private Sub Update(Of T)(ByRef field As T, value As T)
-            field = value
-            View?.Changed()
-        End Sub
+        Public Property VisibleIndex As Integer = -1
     End Class
 
     Public Class GridColumnCollection
-        Inherits Collection(Of GridColumn)
-
-        Private ReadOnly view As BaseView
-
-        Friend Sub New(view As BaseView)
-            Me.view = view
-        End Sub
-
-        Public Sub AddRange(columns As GridColumn())
-            For Each column In columns
-                Add(column)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
-            MyBase.InsertItem(index, item)
-            item.View = view
-            view.Changed()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As GridColumn)
-            MyBase.SetItem(index, item)
-            item.View = view
-            view.Changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            Me(index).View = Nothing
-            MyBase.RemoveItem(index)
-            view.Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each column In Me
-                column.View = Nothing
-            Next
-            MyBase.ClearItems()
-            view.Changed()
-        End Sub
+        Inherits List(Of GridColumn)
     End Class
 
 End Namespace
