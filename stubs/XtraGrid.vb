@@ -120,18 +120,53 @@ Namespace DevExpress.XtraGrid
     End Class
 
     ''' <summary>
-    ''' A DataGridView that only treats entering its new row as a user adding a row when the bound
-    ''' list has not already grown. Mono's DataGridView otherwise takes an item added to an empty
-    ''' bound list in code for the user entering the new row, adds a second item and then throws.
+    ''' A DataGridView whose new row adds an item to the bound list only once a value is entered in
+    ''' one of its cells. Mono's DataGridView adds one as soon as its new row becomes current.
     ''' </summary>
     Friend Class Table
         Inherits DataGridView
 
+        Private enteredValue As Object
+
+        Private ReadOnly Property Manager As CurrencyManager
+            Get
+                Return DirectCast(BindingContext(DataSource, DataMember), CurrencyManager)
+            End Get
+        End Property
+
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            Dim manager = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing,
-                             TryCast(BindingContext(DataSource, DataMember), CurrencyManager))
-            If manager IsNot Nothing AndAlso manager.Count > Rows.Count - 1 Then Return
-            MyBase.OnUserAddedRow(e)
+        End Sub
+
+        ''' <summary>
+        ''' Mono moves the list's position to the row that becomes current, and back to the last item
+        ''' when that is the new row; the position goes there first, so the new row stays current.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If rowIndex > 0 AndAlso rowIndex = NewRowIndex Then Manager.Position = rowIndex - 1
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
+            enteredValue = If(e.RowIndex = NewRowIndex, e.FormattedValue, Nothing)
+            MyBase.OnCellValidating(e)
+        End Sub
+
+        ''' <summary>
+        ''' An edit of the new row that entered a value adds the item and moves to its row. Mono keeps
+        ''' a new row edited without a value as a row of its own; the rows are bound again once the
+        ''' edit has ended.
+        ''' </summary>
+        Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            If e.RowIndex <> NewRowIndex Then Return
+            If String.IsNullOrEmpty(TryCast(enteredValue, String)) Then
+                BeginInvoke(New MethodInvoker(AddressOf Manager.Refresh))
+            Else
+                Manager.AddNew()
+                CurrentCell = Rows(Manager.Position).Cells(e.ColumnIndex)
+                CurrentCell.Value = enteredValue
+                Manager.EndCurrentEdit()
+            End If
         End Sub
     End Class
 

@@ -78,6 +78,16 @@ Public Class RegisteredUsersFormTests
             Next
 
             Assert.Equal(Enumerable.Range(0, Header.Length).Select(Function(column) "v" & column), Fields(Users(form).Single()))
+
+            ' Typing into the new item row, entered from the first row, adds a user that holds the value.
+            For Each name In {"Ann", "Bea"}
+                Grid(form).CurrentCell = Grid(form).Rows(0).Cells(2)
+                Grid(form).CurrentCell = Grid(form).Rows(Grid(form).NewRowIndex).Cells(2)
+                Grid(form).BeginEdit(True)
+                Grid(form).EditingControl.Text = name
+                Grid(form).EndEdit()
+            Next
+            Assert.Equal({"v2", "Ann", "Bea"}, Users(form).Select(Function(user) user.FirstName))
         End Using
     End Sub
 
@@ -121,6 +131,9 @@ Public Class RegisteredUsersFormTests
             Assert.False(File.Exists("Registration.que"))
             form.FilePathEdit.Text = folder
             form.ValidateChildren(ValidationConstraints.None)
+            ' Enter in the last cell of the user's row makes the new item row current; nothing is typed into it.
+            Grid(form).CurrentCell = Grid(form).Rows(0).Cells(9)
+            Grid(form).CurrentCell = Grid(form).Rows(1).Cells(9)
 
             form.SaveButton.PerformClick()
         End Using
