@@ -48,8 +48,13 @@ Public NotInheritable Class ContactEntry : Implements IEquatable(Of ContactEntry
         Return False
     End Function
 
+    ''' <summary>
+    ''' Hashes Value as Option Compare Text compares it, so equal entries get one hash code; an
+    ''' unset Value counts as empty, as it does in Equals.
+    ''' </summary>
     Public Overrides Function GetHashCode() As Integer
-        Return Value.GetHashCode + Type.GetHashCode + Caption.GetHashCode
+        Dim textCompare = CompareOptions.IgnoreCase Or CompareOptions.IgnoreKanaType Or CompareOptions.IgnoreWidth
+        Return CultureInfo.CurrentCulture.CompareInfo.GetHashCode(If(Value, String.Empty), textCompare) + Type.GetHashCode + Caption.GetHashCode
     End Function
 
 End Class

@@ -72,7 +72,7 @@ Public NotInheritable Class ContactForm
     ''' </summary>
     Private Sub btnSave(sender As Object, e As EventArgs) Handles SimpleButton1.Click
 
-        ' Any failure here is only written to the console. No message is shown and the form keeps
+        ' Any failure here is written to the console and shown in a message box, and the form keeps
         ' its values.
         Try
             '|Eine Instanz des Serialisierers wird erstellt.|
@@ -176,10 +176,11 @@ Public NotInheritable Class ContactForm
             ' The serializer output is passed through ToCleanQue before writing.
             Dim QueStr As String = NodeFactory.ToCleanQue(CQueryV3.LibCreateQueryFromListOfVariables(tmpCPersonalDataV3))
             ' UTF8Encoding(False) writes no byte order mark. WriteAllText replaces an existing
-            ' file, and an empty or invalid path throws into the Catch.
+            ' file, and an empty or invalid path throws into the Catch, which shows the error.
             System.IO.File.WriteAllText(Me.ButtonEdit1.Text, QueStr, New System.Text.UTF8Encoding(False))
         Catch ex As Exception
             Console.WriteLine(ex.ToString)
+            MessageBox.Show(ex.Message, "Speichern der Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

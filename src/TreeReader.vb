@@ -96,11 +96,12 @@ Friend Partial Module TreeReader
                 End Try
             End While
 
-            ' Exactly one node must remain, and its type must be exactly ConfigNode, not a
-            ' subtype.
+            ' Exactly one node must remain, its type must be exactly ConfigNode, not a subtype, and
+            ' its ']' must have been read.
             If nodeStack.Count = 1 Then
                 lastNode = nodeStack.Pop()
                 If lastNode.GetType().Equals(GetType(ConfigNode)) Then
+                    If DirectCast(lastNode, ConfigNode).IsOpen Then Throw New ReadFailedException(StringDecoder.Decode(-1583738172))
                     Return DirectCast(lastNode, ConfigNode)
                 End If
                 Throw New ReadFailedException(String.Format(StringDecoder.Decode(-1583738343), GetType(ConfigNode).ToString(), lastNode.GetType().ToString()))

@@ -32,22 +32,20 @@ Public Class ContactFormTests
     <Theory>
     <InlineData("")>
     <InlineData("/no/such/folder/contact.que")>
-    Public Sub SaveToAnUnusablePathOnlyPrintsTheError(ByVal file As String)
-        Dim output As New StringWriter()
-        Dim console = System.Console.Out
-        System.Console.SetOut(output)
-        Try
-            Using form As New ContactForm()
-                form.Show()
-                form.TextEdit2.Text = "Ottostr. 12"
-                form.ButtonEdit1.Text = file
-                form.SimpleButton1.PerformClick()
-                Assert.Equal("Ottostr. 12", form.TextEdit2.Text)
-            End Using
-        Finally
-            System.Console.SetOut(console)
-        End Try
-        Assert.Contains("Exception", output.ToString())
+    Public Sub SaveToAnUnusablePathWritesNothingAndShowsTheError(ByVal file As String)
+        Dim message As String = Nothing
+        Using form As New ContactForm()
+            form.Show()
+            form.TextEdit2.Text = "Ottostr. 12"
+            form.ButtonEdit1.Text = file
+            Answering(Sub() form.SimpleButton1.PerformClick(),
+                      Sub(box)
+                          message = box.Text
+                          PressOk(box)
+                      End Sub)
+            Assert.Equal("Ottostr. 12", form.TextEdit2.Text)
+        End Using
+        Assert.Equal("Speichern der Datei", message)
         Assert.False(IO.File.Exists(file))
     End Sub
 

@@ -59,7 +59,10 @@ Public Class RegisteredUserTests
     Public Sub ContactEntriesAreEqualByValueIgnoringCaseTypeAndCaption()
         Dim entry As New ContactEntry With {.Value = "A@Example.org", .Type = ContactEntry.ContactType.Mail, .Caption = ContactEntry.eCaption.Direct}
 
-        Assert.True(entry.Equals(New ContactEntry With {.Value = "a@example.ORG", .Type = ContactEntry.ContactType.Mail, .Caption = ContactEntry.eCaption.Direct}))
+        Dim same As New ContactEntry With {.Value = "a@example.ORG", .Type = ContactEntry.ContactType.Mail, .Caption = ContactEntry.eCaption.Direct}
+        Assert.True(entry.Equals(same))
+        Assert.Equal(entry.GetHashCode(), same.GetHashCode())
+        Assert.Equal(New ContactEntry With {.Value = ""}.GetHashCode(), New ContactEntry().GetHashCode())
         Assert.False(entry.Equals(New ContactEntry With {.Value = "A@Example.org", .Type = ContactEntry.ContactType.Tel, .Caption = ContactEntry.eCaption.Direct}))
         Assert.False(entry.Equals(New ContactEntry With {.Value = "A@Example.org", .Type = ContactEntry.ContactType.Mail, .Caption = ContactEntry.eCaption.Mobile}))
         Assert.False(entry.Equals(CObj(Nothing)))
