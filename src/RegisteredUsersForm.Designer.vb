@@ -35,26 +35,26 @@ Partial Class RegisteredUsersForm
         Dim ExcelSourceOptions1 As DevExpress.DataAccess.Excel.ExcelSourceOptions = New DevExpress.DataAccess.Excel.ExcelSourceOptions(ExcelWorksheetSettings1)
         Me.MainSplitContainer = New DevExpress.XtraEditors.SplitContainerControl()
         Me.InputSplitContainer = New DevExpress.XtraEditors.SplitContainerControl()
-        Me.ComboBoxLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.DomainLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SheetComboBox = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.NameEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.AddressMemo = New DevExpress.XtraEditors.MemoEdit()
-        Me.PostalCodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DomainDescriptionMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.EmailEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtensionEdit = New DevExpress.XtraEditors.TextEdit()
         Me.PhoneNumberEdit = New DevExpress.XtraEditors.TextEdit()
         Me.InfoRichEdit = New DevExpress.XtraRichEdit.RichEditControl()
         Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ImportButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ExportButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.FilterGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.EmailFilterEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.LastNameFilterEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.FirstNameFilterEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.SalutationFilterEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.WindowsUserFilterEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AgentGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.AgentExtensionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AgentPhoneNumberEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AgentAreaCodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AgentCountryCodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AgentDateEdit = New DevExpress.XtraEditors.TextEdit()
         Me.SaveButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.FilePathLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.FilePathEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FolderNameLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.FolderNameEdit = New DevExpress.XtraEditors.TextEdit()
         Me.RegisteredUsersGrid = New DevExpress.XtraGrid.GridControl()
         Me.RegisteredUsersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.UsersGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
@@ -79,18 +79,18 @@ Partial Class RegisteredUsersForm
         Me.InputSplitContainer.SuspendLayout()
         CType(Me.SheetComboBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AddressMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PostalCodeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DomainDescriptionMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.EmailEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ExtensionEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PhoneNumberEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.FilterGroup.SuspendLayout()
-        CType(Me.EmailFilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LastNameFilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FirstNameFilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SalutationFilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.WindowsUserFilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FilePathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AgentGroup, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.AgentGroup.SuspendLayout()
+        CType(Me.AgentExtensionEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AgentPhoneNumberEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AgentAreaCodeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AgentCountryCodeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AgentDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FolderNameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegisteredUsersGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegisteredUsersBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UsersGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -115,10 +115,10 @@ Partial Class RegisteredUsersForm
         Me.MainSplitContainer.Panel2.Controls.Add(Me.TitleLabel)
         Me.MainSplitContainer.Panel2.Controls.Add(Me.ImportButton)
         Me.MainSplitContainer.Panel2.Controls.Add(Me.ExportButton)
-        Me.MainSplitContainer.Panel2.Controls.Add(Me.FilterGroup)
+        Me.MainSplitContainer.Panel2.Controls.Add(Me.AgentGroup)
         Me.MainSplitContainer.Panel2.Controls.Add(Me.SaveButton)
-        Me.MainSplitContainer.Panel2.Controls.Add(Me.FilePathLabel)
-        Me.MainSplitContainer.Panel2.Controls.Add(Me.FilePathEdit)
+        Me.MainSplitContainer.Panel2.Controls.Add(Me.FolderNameLabel)
+        Me.MainSplitContainer.Panel2.Controls.Add(Me.FolderNameEdit)
         Me.MainSplitContainer.Panel2.Controls.Add(Me.RegisteredUsersGrid)
         Me.MainSplitContainer.Panel2.Text = "Panel2"
         Me.MainSplitContainer.Size = New System.Drawing.Size(909, 554)
@@ -133,12 +133,12 @@ Partial Class RegisteredUsersForm
         '
         'InputSplitContainer.Panel1
         '
-        Me.InputSplitContainer.Panel1.Controls.Add(Me.ComboBoxLabel)
+        Me.InputSplitContainer.Panel1.Controls.Add(Me.DomainLabel)
         Me.InputSplitContainer.Panel1.Controls.Add(Me.SheetComboBox)
         Me.InputSplitContainer.Panel1.Controls.Add(Me.NameEdit)
-        Me.InputSplitContainer.Panel1.Controls.Add(Me.AddressMemo)
-        Me.InputSplitContainer.Panel1.Controls.Add(Me.PostalCodeEdit)
+        Me.InputSplitContainer.Panel1.Controls.Add(Me.DomainDescriptionMemo)
         Me.InputSplitContainer.Panel1.Controls.Add(Me.EmailEdit)
+        Me.InputSplitContainer.Panel1.Controls.Add(Me.ExtensionEdit)
         Me.InputSplitContainer.Panel1.Controls.Add(Me.PhoneNumberEdit)
         Me.InputSplitContainer.Panel1.Text = "Panel1"
         '
@@ -150,13 +150,13 @@ Partial Class RegisteredUsersForm
         Me.InputSplitContainer.SplitterPosition = 504
         Me.InputSplitContainer.TabIndex = 14
         '
-        'ComboBoxLabel
+        'DomainLabel
         '
-        Me.ComboBoxLabel.Location = New System.Drawing.Point(12, 14)
-        Me.ComboBoxLabel.Name = "lcToolBottom"
-        Me.ComboBoxLabel.Size = New System.Drawing.Size(30, 13)
-        Me.ComboBoxLabel.TabIndex = 14
-        Me.ComboBoxLabel.Text = "Domain"
+        Me.DomainLabel.Location = New System.Drawing.Point(12, 14)
+        Me.DomainLabel.Name = "lcToolBottom"
+        Me.DomainLabel.Size = New System.Drawing.Size(30, 13)
+        Me.DomainLabel.TabIndex = 14
+        Me.DomainLabel.Text = "Domain"
         '
         'SheetComboBox
         '
@@ -182,41 +182,41 @@ Partial Class RegisteredUsersForm
         Me.NameEdit.Size = New System.Drawing.Size(108, 20)
         Me.NameEdit.TabIndex = 19
         '
-        'AddressMemo
+        'DomainDescriptionMemo
         '
-        Me.AddressMemo.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.DomainDescriptionMemo.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.AddressMemo.Location = New System.Drawing.Point(12, 33)
-        Me.AddressMemo.MinimumSize = New System.Drawing.Size(400, 40)
-        Me.AddressMemo.Name = "mleDomainBeschreibung"
-        Me.AddressMemo.Properties.NullValuePrompt = "Domain Beschreibung"
-        Me.AddressMemo.Properties.NullValuePromptShowForEmptyValue = True
-        Me.AddressMemo.Properties.ShowNullValuePromptWhenFocused = True
-        Me.AddressMemo.Size = New System.Drawing.Size(485, 40)
-        Me.AddressMemo.TabIndex = 15
-        '
-        'PostalCodeEdit
-        '
-        Me.PostalCodeEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PostalCodeEdit.Location = New System.Drawing.Point(393, 79)
-        Me.PostalCodeEdit.Name = "tetAdminEmail"
-        Me.PostalCodeEdit.Properties.NullValuePrompt = "EMail"
-        Me.PostalCodeEdit.Properties.NullValuePromptShowForEmptyValue = True
-        Me.PostalCodeEdit.Properties.ShowNullValuePromptWhenFocused = True
-        Me.PostalCodeEdit.Size = New System.Drawing.Size(104, 20)
-        Me.PostalCodeEdit.TabIndex = 17
+        Me.DomainDescriptionMemo.Location = New System.Drawing.Point(12, 33)
+        Me.DomainDescriptionMemo.MinimumSize = New System.Drawing.Size(400, 40)
+        Me.DomainDescriptionMemo.Name = "mleDomainBeschreibung"
+        Me.DomainDescriptionMemo.Properties.NullValuePrompt = "Domain Beschreibung"
+        Me.DomainDescriptionMemo.Properties.NullValuePromptShowForEmptyValue = True
+        Me.DomainDescriptionMemo.Properties.ShowNullValuePromptWhenFocused = True
+        Me.DomainDescriptionMemo.Size = New System.Drawing.Size(485, 40)
+        Me.DomainDescriptionMemo.TabIndex = 15
         '
         'EmailEdit
         '
-        Me.EmailEdit.Location = New System.Drawing.Point(12, 79)
-        Me.EmailEdit.MinimumSize = New System.Drawing.Size(290, 20)
-        Me.EmailEdit.Name = "tetAdminDurchwahl"
-        Me.EmailEdit.Properties.NullValuePrompt = "Durchwahl"
+        Me.EmailEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.EmailEdit.Location = New System.Drawing.Point(393, 79)
+        Me.EmailEdit.Name = "tetAdminEmail"
+        Me.EmailEdit.Properties.NullValuePrompt = "EMail"
         Me.EmailEdit.Properties.NullValuePromptShowForEmptyValue = True
         Me.EmailEdit.Properties.ShowNullValuePromptWhenFocused = True
-        Me.EmailEdit.Size = New System.Drawing.Size(375, 20)
-        Me.EmailEdit.TabIndex = 16
+        Me.EmailEdit.Size = New System.Drawing.Size(104, 20)
+        Me.EmailEdit.TabIndex = 17
+        '
+        'ExtensionEdit
+        '
+        Me.ExtensionEdit.Location = New System.Drawing.Point(12, 79)
+        Me.ExtensionEdit.MinimumSize = New System.Drawing.Size(290, 20)
+        Me.ExtensionEdit.Name = "tetAdminDurchwahl"
+        Me.ExtensionEdit.Properties.NullValuePrompt = "Durchwahl"
+        Me.ExtensionEdit.Properties.NullValuePromptShowForEmptyValue = True
+        Me.ExtensionEdit.Properties.ShowNullValuePromptWhenFocused = True
+        Me.ExtensionEdit.Size = New System.Drawing.Size(375, 20)
+        Me.ExtensionEdit.TabIndex = 16
         '
         'PhoneNumberEdit
         '
@@ -267,59 +267,59 @@ Partial Class RegisteredUsersForm
         Me.ExportButton.TabIndex = 9
         Me.ExportButton.Text = "Zeile entfernen"
         '
-        'FilterGroup
+        'AgentGroup
         '
-        Me.FilterGroup.Controls.Add(Me.EmailFilterEdit)
-        Me.FilterGroup.Controls.Add(Me.LastNameFilterEdit)
-        Me.FilterGroup.Controls.Add(Me.FirstNameFilterEdit)
-        Me.FilterGroup.Controls.Add(Me.SalutationFilterEdit)
-        Me.FilterGroup.Controls.Add(Me.WindowsUserFilterEdit)
-        Me.FilterGroup.Location = New System.Drawing.Point(12, 278)
-        Me.FilterGroup.Name = "GroupControlAgent"
-        Me.FilterGroup.Size = New System.Drawing.Size(884, 59)
-        Me.FilterGroup.TabIndex = 8
-        Me.FilterGroup.Text = "Agent"
-        Me.FilterGroup.Visible = False
+        Me.AgentGroup.Controls.Add(Me.AgentExtensionEdit)
+        Me.AgentGroup.Controls.Add(Me.AgentPhoneNumberEdit)
+        Me.AgentGroup.Controls.Add(Me.AgentAreaCodeEdit)
+        Me.AgentGroup.Controls.Add(Me.AgentCountryCodeEdit)
+        Me.AgentGroup.Controls.Add(Me.AgentDateEdit)
+        Me.AgentGroup.Location = New System.Drawing.Point(12, 278)
+        Me.AgentGroup.Name = "GroupControlAgent"
+        Me.AgentGroup.Size = New System.Drawing.Size(884, 59)
+        Me.AgentGroup.TabIndex = 8
+        Me.AgentGroup.Text = "Agent"
+        Me.AgentGroup.Visible = False
         '
-        'EmailFilterEdit
+        'AgentExtensionEdit
         '
-        Me.EmailFilterEdit.Location = New System.Drawing.Point(640, 30)
-        Me.EmailFilterEdit.Name = "TextEdit5"
-        Me.EmailFilterEdit.Properties.NullValuePrompt = "Durchwahl"
-        Me.EmailFilterEdit.Size = New System.Drawing.Size(153, 20)
-        Me.EmailFilterEdit.TabIndex = 4
+        Me.AgentExtensionEdit.Location = New System.Drawing.Point(640, 30)
+        Me.AgentExtensionEdit.Name = "TextEdit5"
+        Me.AgentExtensionEdit.Properties.NullValuePrompt = "Durchwahl"
+        Me.AgentExtensionEdit.Size = New System.Drawing.Size(153, 20)
+        Me.AgentExtensionEdit.TabIndex = 4
         '
-        'LastNameFilterEdit
+        'AgentPhoneNumberEdit
         '
-        Me.LastNameFilterEdit.Location = New System.Drawing.Point(482, 30)
-        Me.LastNameFilterEdit.Name = "TextEdit4"
-        Me.LastNameFilterEdit.Properties.NullValuePrompt = "Rufnummer"
-        Me.LastNameFilterEdit.Size = New System.Drawing.Size(153, 20)
-        Me.LastNameFilterEdit.TabIndex = 3
+        Me.AgentPhoneNumberEdit.Location = New System.Drawing.Point(482, 30)
+        Me.AgentPhoneNumberEdit.Name = "TextEdit4"
+        Me.AgentPhoneNumberEdit.Properties.NullValuePrompt = "Rufnummer"
+        Me.AgentPhoneNumberEdit.Size = New System.Drawing.Size(153, 20)
+        Me.AgentPhoneNumberEdit.TabIndex = 3
         '
-        'FirstNameFilterEdit
+        'AgentAreaCodeEdit
         '
-        Me.FirstNameFilterEdit.Location = New System.Drawing.Point(323, 30)
-        Me.FirstNameFilterEdit.Name = "TextEdit3"
-        Me.FirstNameFilterEdit.Properties.NullValuePrompt = "Ortsvorwahl"
-        Me.FirstNameFilterEdit.Size = New System.Drawing.Size(153, 20)
-        Me.FirstNameFilterEdit.TabIndex = 2
+        Me.AgentAreaCodeEdit.Location = New System.Drawing.Point(323, 30)
+        Me.AgentAreaCodeEdit.Name = "TextEdit3"
+        Me.AgentAreaCodeEdit.Properties.NullValuePrompt = "Ortsvorwahl"
+        Me.AgentAreaCodeEdit.Size = New System.Drawing.Size(153, 20)
+        Me.AgentAreaCodeEdit.TabIndex = 2
         '
-        'SalutationFilterEdit
+        'AgentCountryCodeEdit
         '
-        Me.SalutationFilterEdit.Location = New System.Drawing.Point(164, 30)
-        Me.SalutationFilterEdit.Name = "TextEdit2"
-        Me.SalutationFilterEdit.Properties.NullValuePrompt = "Landesvorwahl"
-        Me.SalutationFilterEdit.Size = New System.Drawing.Size(153, 20)
-        Me.SalutationFilterEdit.TabIndex = 1
+        Me.AgentCountryCodeEdit.Location = New System.Drawing.Point(164, 30)
+        Me.AgentCountryCodeEdit.Name = "TextEdit2"
+        Me.AgentCountryCodeEdit.Properties.NullValuePrompt = "Landesvorwahl"
+        Me.AgentCountryCodeEdit.Size = New System.Drawing.Size(153, 20)
+        Me.AgentCountryCodeEdit.TabIndex = 1
         '
-        'WindowsUserFilterEdit
+        'AgentDateEdit
         '
-        Me.WindowsUserFilterEdit.Location = New System.Drawing.Point(5, 30)
-        Me.WindowsUserFilterEdit.Name = "tetAdminLandesvorwahl"
-        Me.WindowsUserFilterEdit.Properties.NullValuePrompt = "Datum"
-        Me.WindowsUserFilterEdit.Size = New System.Drawing.Size(153, 20)
-        Me.WindowsUserFilterEdit.TabIndex = 0
+        Me.AgentDateEdit.Location = New System.Drawing.Point(5, 30)
+        Me.AgentDateEdit.Name = "tetAdminLandesvorwahl"
+        Me.AgentDateEdit.Properties.NullValuePrompt = "Datum"
+        Me.AgentDateEdit.Size = New System.Drawing.Size(153, 20)
+        Me.AgentDateEdit.TabIndex = 0
         '
         'SaveButton
         '
@@ -330,23 +330,23 @@ Partial Class RegisteredUsersForm
         Me.SaveButton.TabIndex = 7
         Me.SaveButton.Text = "Anlegen"
         '
-        'FilePathLabel
+        'FolderNameLabel
         '
-        Me.FilePathLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.FilePathLabel.Location = New System.Drawing.Point(13, 367)
-        Me.FilePathLabel.Name = "LabelControl1"
-        Me.FilePathLabel.Size = New System.Drawing.Size(97, 13)
-        Me.FilePathLabel.TabIndex = 6
-        Me.FilePathLabel.Text = "Ordner-Name for the SIP"
+        Me.FolderNameLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.FolderNameLabel.Location = New System.Drawing.Point(13, 367)
+        Me.FolderNameLabel.Name = "LabelControl1"
+        Me.FolderNameLabel.Size = New System.Drawing.Size(97, 13)
+        Me.FolderNameLabel.TabIndex = 6
+        Me.FolderNameLabel.Text = "Ordner-Name for the SIP"
         '
-        'FilePathEdit
+        'FolderNameEdit
         '
-        Me.FilePathEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.FolderNameEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.FilePathEdit.Location = New System.Drawing.Point(114, 364)
-        Me.FilePathEdit.Name = "tetEmpfangerEmails"
-        Me.FilePathEdit.Size = New System.Drawing.Size(691, 20)
-        Me.FilePathEdit.TabIndex = 5
+        Me.FolderNameEdit.Location = New System.Drawing.Point(114, 364)
+        Me.FolderNameEdit.Name = "tetEmpfangerEmails"
+        Me.FolderNameEdit.Size = New System.Drawing.Size(691, 20)
+        Me.FolderNameEdit.TabIndex = 5
         '
         'RegisteredUsersGrid
         '
@@ -526,18 +526,18 @@ Partial Class RegisteredUsersForm
         Me.InputSplitContainer.ResumeLayout(False)
         CType(Me.SheetComboBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AddressMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PostalCodeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DomainDescriptionMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EmailEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ExtensionEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PhoneNumberEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.FilterGroup.ResumeLayout(False)
-        CType(Me.EmailFilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LastNameFilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FirstNameFilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SalutationFilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.WindowsUserFilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FilePathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AgentGroup, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AgentGroup.ResumeLayout(False)
+        CType(Me.AgentExtensionEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AgentPhoneNumberEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AgentAreaCodeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AgentCountryCodeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AgentDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FolderNameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegisteredUsersGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegisteredUsersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.UsersGridView, System.ComponentModel.ISupportInitialize).EndInit()
@@ -560,15 +560,15 @@ Partial Class RegisteredUsersForm
     Friend WithEvents EmailColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents UserTypeColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents RegisteredUsersBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents FilePathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FilePathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FolderNameLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FolderNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents LastNameFilterEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents FirstNameFilterEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SalutationFilterEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents WindowsUserFilterEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents EmailFilterEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AgentGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents AgentPhoneNumberEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AgentAreaCodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AgentCountryCodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AgentDateEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AgentExtensionEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ImportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents OpenFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
@@ -577,12 +577,12 @@ Partial Class RegisteredUsersForm
     Friend WithEvents SalutationComboBox As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     Friend WithEvents UserTypeComboBox As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     Friend WithEvents InputSplitContainer As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents ComboBoxLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DomainLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SheetComboBox As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents NameEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents AddressMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents PostalCodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DomainDescriptionMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents EmailEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtensionEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PhoneNumberEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents InfoRichEdit As DevExpress.XtraRichEdit.RichEditControl

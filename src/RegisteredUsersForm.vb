@@ -203,9 +203,9 @@ Gemaess vereinbarter Vertrag sind entsp. Eilechselung der Domain Import notwendi
         ' These paths go through GetPropertyName, so each field is bound to a property of the view
         ' model's Customer, not of the view model itself. The property names must match the
         ' Customer members exactly.
-        AddressMemo.DataBindings.Add("Text", viewModel, GetPropertyName("mleDomainBeschreibung"))
-        EmailEdit.DataBindings.Add("Text", viewModel, GetPropertyName("tetAdminDurchwahl"))
-        PostalCodeEdit.DataBindings.Add("Text", viewModel, GetPropertyName("tetAdminEmail"))
+        DomainDescriptionMemo.DataBindings.Add("Text", viewModel, GetPropertyName("mleDomainBeschreibung"))
+        ExtensionEdit.DataBindings.Add("Text", viewModel, GetPropertyName("tetAdminDurchwahl"))
+        EmailEdit.DataBindings.Add("Text", viewModel, GetPropertyName("tetAdminEmail"))
         SheetComboBox.DataBindings.Add("Text", viewModel, GetPropertyName("lceAdminName"))
         NameEdit.DataBindings.Add("Text", viewModel, GetPropertyName("FirstName"))
         PhoneNumberEdit.DataBindings.Add("Text", viewModel, GetPropertyName("tetAdminRufnummer"))
@@ -219,7 +219,7 @@ Gemaess vereinbarter Vertrag sind entsp. Eilechselung der Domain Import notwendi
 
         ' Unlike the entry fields above, this binding and TitleLoadFile below use plain property
         ' names directly on the view model.
-        FilePathEdit.DataBindings.Add("Text", viewModel, "FolderName")
+        FolderNameEdit.DataBindings.Add("Text", viewModel, "FolderName")
 
         SaveButton.BindCommand(New DelegateCommand(Sub() viewModel.Save()), Nothing, Nothing)
         ' The bound TitleLoadFile value replaces the caption set in the designer.

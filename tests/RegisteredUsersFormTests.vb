@@ -121,7 +121,7 @@ Public Class RegisteredUsersFormTests
         Dim folder = Path.Combine(NewFolder(), "new")
         Using form As New RegisteredUsersForm()
             form.Show()
-            Dim entries = {form.AddressMemo, form.EmailEdit, form.PostalCodeEdit, form.SheetComboBox, form.NameEdit, form.PhoneNumberEdit}
+            Dim entries = {form.DomainDescriptionMemo, form.ExtensionEdit, form.EmailEdit, form.SheetComboBox, form.NameEdit, form.PhoneNumberEdit}
             For i = 0 To entries.Length - 1
                 entries(i).Text = "c" & i
             Next
@@ -129,7 +129,7 @@ Public Class RegisteredUsersFormTests
                 .EMail = "eva@example.org", .Landesvorwahl = "49", .CityCode = "0221", .Rufnummer = "939748", .Extension = "", .BenutzerTyp = "Customer"})
             form.SaveButton.PerformClick()
             Assert.False(File.Exists("Registration.que"))
-            form.FilePathEdit.Text = folder
+            form.FolderNameEdit.Text = folder
             form.ValidateChildren(ValidationConstraints.None)
             ' Enter in the last cell of the user's row makes the new item row current; nothing is typed into it.
             Grid(form).CurrentCell = Grid(form).Rows(0).Cells(9)
