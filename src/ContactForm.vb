@@ -76,108 +76,94 @@ Public NotInheritable Class ContactForm
         ' its values.
         Try
             '|Eine Instanz des Serialisierers wird erstellt.|
-            Dim CQueryV3 As New ContactSerializer
+            Dim serializer As New ContactSerializer
             '|Eine Instanz der Kontaktdaten wird erstellt.|
-            Dim tmpCPersonalDataV3 As New ContactRecord
-            tmpCPersonalDataV3.Street = Me.TextEdit2.Text               '|Straße set|
-            tmpCPersonalDataV3.Building = Me.TextEdit14.Text            '|Gebäude set|
-            tmpCPersonalDataV3.State = Me.TextEdit15.Text               '|state set|
-            tmpCPersonalDataV3.City = Me.TextEdit17.Text                '|city set|
-            tmpCPersonalDataV3.Zip = Me.TextEdit16.Text                 '|zip set|
-            tmpCPersonalDataV3.ZipCity = Me.TextEdit18.Text             '|PLZ/City set|
-            tmpCPersonalDataV3.Remark = Me.TextEdit20.Text              '|remark set|
-            tmpCPersonalDataV3.RemarkOnline = Me.ComboBoxEdit1.Text     '|online set|
-            tmpCPersonalDataV3.TextSocialAssessmentAdminLong = Me.TextEdit21.Text   '|gesMed set|
-            tmpCPersonalDataV3.AdditionalRemark = Me.TextEdit24.Text
-            tmpCPersonalDataV3.Supplement = Me.TextEdit25.Text
+            Dim record As New ContactRecord
+            record.Street = Me.TextEdit2.Text               '|Straße set|
+            record.Building = Me.TextEdit14.Text            '|Gebäude set|
+            record.State = Me.TextEdit15.Text               '|state set|
+            record.City = Me.TextEdit17.Text                '|city set|
+            record.Zip = Me.TextEdit16.Text                 '|zip set|
+            record.ZipCity = Me.TextEdit18.Text             '|PLZ/City set|
+            record.Remark = Me.TextEdit20.Text              '|remark set|
+            record.RemarkOnline = Me.ComboBoxEdit1.Text     '|online set|
+            record.TextSocialAssessmentAdminLong = Me.TextEdit21.Text   '|gesMed set|
+            record.AdditionalRemark = Me.TextEdit24.Text
+            record.Supplement = Me.TextEdit25.Text
 
             ' A row is added only when its value field has text; a caption or type chosen for an
             ' empty value is dropped. AdditionalInfos keeps top-to-bottom row order with empty
             ' rows skipped, e.g. rows 1 and 3 filled gives two entries.
-            Dim tmpCPhone1V3 As ContactEntry
+            Dim entry1 As ContactEntry
             If Me.TextEdit7.Text <> String.Empty Then
                 ' With nothing selected, SelectedItem is Nothing, which converts to the enum's
                 ' zero value.
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit10.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit28.SelectedItem
-                tmpCPhone1V3 = New ContactEntry
-                tmpCPhone1V3.Caption = ComboCaption
-                tmpCPhone1V3.Type = ComboContactType
-                tmpCPhone1V3.Value = Me.TextEdit7.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone1V3)
+                entry1 = New ContactEntry
+                entry1.Caption = Me.TextEdit10.SelectedItem
+                entry1.Type = Me.TextEdit28.SelectedItem
+                entry1.Value = Me.TextEdit7.Text
+                record.AdditionalInfos.Add(entry1)
             End If
 
-            Dim tmpCPhone2V3 As ContactEntry
+            Dim entry2 As ContactEntry
             If Not (Me.TextEdit6.Text = String.Empty) Then
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit4.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit29.SelectedItem
-                tmpCPhone2V3 = New ContactEntry
-                tmpCPhone2V3.Caption = ComboCaption
-                tmpCPhone2V3.Type = ComboContactType
-                tmpCPhone2V3.Value = Me.TextEdit6.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone2V3)
+                entry2 = New ContactEntry
+                entry2.Caption = Me.TextEdit4.SelectedItem
+                entry2.Type = Me.TextEdit29.SelectedItem
+                entry2.Value = Me.TextEdit6.Text
+                record.AdditionalInfos.Add(entry2)
             End If
 
-            Dim tmpCPhone5V3 As ContactEntry
+            Dim entry3 As ContactEntry
             If Not (Me.TextEdit5.Text = String.Empty) Then
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit3.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit30.SelectedItem
-                tmpCPhone5V3 = New ContactEntry
-                tmpCPhone5V3.Caption = ComboCaption
-                tmpCPhone5V3.Type = ComboContactType
-                tmpCPhone5V3.Value = Me.TextEdit5.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone5V3)
+                entry3 = New ContactEntry
+                entry3.Caption = Me.TextEdit3.SelectedItem
+                entry3.Type = Me.TextEdit30.SelectedItem
+                entry3.Value = Me.TextEdit5.Text
+                record.AdditionalInfos.Add(entry3)
             End If
 
-            Dim tmpCPhone6V3 As ContactEntry
+            Dim entry4 As ContactEntry
             If Not (Me.TextEdit1.Text = String.Empty) Then
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit13.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit31.SelectedItem
-                tmpCPhone6V3 = New ContactEntry
-                tmpCPhone6V3.Caption = ComboCaption
-                tmpCPhone6V3.Type = ComboContactType
-                tmpCPhone6V3.Value = Me.TextEdit1.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone6V3)
+                entry4 = New ContactEntry
+                entry4.Caption = Me.TextEdit13.SelectedItem
+                entry4.Type = Me.TextEdit31.SelectedItem
+                entry4.Value = Me.TextEdit1.Text
+                record.AdditionalInfos.Add(entry4)
             End If
 
-            Dim tmpCPhone7V3 As ContactEntry
+            Dim entry5 As ContactEntry
             If Not (Me.TextEdit9.Text = String.Empty) Then
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit19.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit32.SelectedItem
-                tmpCPhone7V3 = New ContactEntry
-                tmpCPhone7V3.Caption = ComboCaption
-                tmpCPhone7V3.Type = ComboContactType
-                tmpCPhone7V3.Value = Me.TextEdit9.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone7V3)
+                entry5 = New ContactEntry
+                entry5.Caption = Me.TextEdit19.SelectedItem
+                entry5.Type = Me.TextEdit32.SelectedItem
+                entry5.Value = Me.TextEdit9.Text
+                record.AdditionalInfos.Add(entry5)
             End If
 
-            Dim tmpCPhone8V3 As ContactEntry
+            Dim entry6 As ContactEntry
             If Not (Me.TextEdit12.Text = String.Empty) Then
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit22.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit33.SelectedItem
-                tmpCPhone8V3 = New ContactEntry
-                tmpCPhone8V3.Caption = ComboCaption
-                tmpCPhone8V3.Type = ComboContactType
-                tmpCPhone8V3.Value = Me.TextEdit12.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone8V3)
+                entry6 = New ContactEntry
+                entry6.Caption = Me.TextEdit22.SelectedItem
+                entry6.Type = Me.TextEdit33.SelectedItem
+                entry6.Value = Me.TextEdit12.Text
+                record.AdditionalInfos.Add(entry6)
             End If
 
-            Dim tmpCPhone9V3 As ContactEntry
+            Dim entry7 As ContactEntry
             If Not (Me.TextEdit11.Text = String.Empty) Then
-                Dim ComboCaption As ContactEntry.eCaption = Me.TextEdit23.SelectedItem
-                Dim ComboContactType As ContactEntry.ContactType = Me.TextEdit34.SelectedItem
-                tmpCPhone9V3 = New ContactEntry
-                tmpCPhone9V3.Caption = ComboCaption
-                tmpCPhone9V3.Type = ComboContactType
-                tmpCPhone9V3.Value = Me.TextEdit11.Text
-                tmpCPersonalDataV3.AdditionalInfos.Add(tmpCPhone9V3)
+                entry7 = New ContactEntry
+                entry7.Caption = Me.TextEdit23.SelectedItem
+                entry7.Type = Me.TextEdit34.SelectedItem
+                entry7.Value = Me.TextEdit11.Text
+                record.AdditionalInfos.Add(entry7)
             End If
 
             ' The serializer output is passed through ToCleanQue before writing.
-            Dim QueStr As String = NodeFactory.ToCleanQue(CQueryV3.LibCreateQueryFromListOfVariables(tmpCPersonalDataV3))
+            Dim queText As String = NodeFactory.ToCleanQue(serializer.LibCreateQueryFromListOfVariables(record))
             ' UTF8Encoding(False) writes no byte order mark. WriteAllText replaces an existing
             ' file, and an empty or invalid path throws into the Catch, which shows the error.
-            System.IO.File.WriteAllText(Me.ButtonEdit1.Text, QueStr, New System.Text.UTF8Encoding(False))
+            System.IO.File.WriteAllText(Me.ButtonEdit1.Text, queText, New System.Text.UTF8Encoding(False))
         Catch ex As Exception
             Console.WriteLine(ex.ToString)
             MessageBox.Show(ex.Message, "Speichern der Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -199,7 +185,7 @@ Public NotInheritable Class ContactForm
             ' save to.
             If Me.XtraOpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
                 ' Setting EditValue updates the path text that btnSave reads.
-                CType(Me.ButtonEdit1, DevExpress.XtraEditors.BaseEdit).EditValue = Me.XtraOpenFileDialog1.FileName
+                Me.ButtonEdit1.EditValue = Me.XtraOpenFileDialog1.FileName
             End If
         End If
     End Sub

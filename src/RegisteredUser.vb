@@ -144,24 +144,20 @@ Public Class RegisteredUser : Inherits RecordBase(Of CompanyData, RegisteredUser
     End Property
 
     Private Function CreateNewMail(Mailaddress As String) As ContactEntry
-        Return CreateNewMail(Mailaddress, ContactEntry.ContactType.Mail)
+        Return CreateNewEntry(Mailaddress, ContactEntry.ContactType.Mail)
     End Function
 
-    ''' <summary>
-    ''' Calls the two-argument CreateNewMail with type Tel. The parameter name does not limit it to
-    ''' mail addresses.
-    ''' </summary>
-    Private Function CreateNewTel(Mailaddress As String) As ContactEntry
-        Return CreateNewMail(Mailaddress, ContactEntry.ContactType.Tel)
+    Private Function CreateNewTel(phoneNumber As String) As ContactEntry
+        Return CreateNewEntry(phoneNumber, ContactEntry.ContactType.Tel)
     End Function
 
-    Private Function CreateNewMail(Mailaddress As String, type As ContactEntry.ContactType) As ContactEntry
+    Private Function CreateNewEntry(value As String, type As ContactEntry.ContactType) As ContactEntry
         Dim _retval As New ContactEntry
 
         ' Entries built here always carry caption unknown.
         _retval.Caption = ContactEntry.eCaption.unknown
         _retval.Type = type
-        _retval.Value = Mailaddress
+        _retval.Value = value
 
         Return _retval
 
@@ -229,9 +225,9 @@ Public Class RegisteredUser : Inherits RecordBase(Of CompanyData, RegisteredUser
         Return _retval
     End Function
 
-    Friend Sub SaveToRecord(ByRef bean As CompanyData)
+    Friend Sub SaveToRecord(ByRef record As CompanyData)
 
-        With bean
+        With record
             .Anrede = Me.Anrede
             .FirstName = Me.FirstName
             .LastName = Me.LastName
